@@ -1,0 +1,52 @@
+Imports System.IO
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports System.Xml.Serialization
+
+Public Class SerializationTests
+    Private Shared Sub AssertSameRows(copy As parkingDataSet)
+        Assert.Equal("secret", copy.login.FindBynm("admin").pass)
+        Assert.Equal(#12/31/2026#, copy.VehicleDetails.FindByid("V1").memberExpDate)
+        Assert.Equal({"V1", "V2"}, {copy.vehiclelog(0).id, copy.vehiclelog(1).id})
+        Assert.Equal(#12/15/2026 8:30:00 AM#, copy.vehiclelog(0).intime)
+        Assert.True(copy.vehiclelog(1).IsouttimeNull())
+    End Sub
+
+    <Fact>
+    Public Sub WriteXmlWithSchemaThenReadXmlGivesTheTypedRowsBack()
+        Dim text As New StringWriter()
+        Sample.Filled().WriteXml(text, XmlWriteMode.WriteSchema)
+
+        Dim copy As New parkingDataSet()
+        copy.ReadXml(New StringReader(text.ToString()))
+        AssertSameRows(copy)
+    End Sub
+
+    <Theory>
+    <InlineData(SchemaSerializationMode.IncludeSchema)>
+    <InlineData(SchemaSerializationMode.ExcludeSchema)>
+    Public Sub XmlSerializerRoundTrips(mode As SchemaSerializationMode)
+        Dim ds As parkingDataSet = Sample.Filled()
+        ds.SchemaSerializationMode = mode
+        Dim serializer As New XmlSerializer(GetType(parkingDataSet))
+        Dim text As New StringWriter()
+        serializer.Serialize(text, ds)
+
+        AssertSameRows(CType(serializer.Deserialize(New StringReader(text.ToString())), parkingDataSet))
+    End Sub
+
+    <Theory>
+    <InlineData(SchemaSerializationMode.IncludeSchema)>
+    <InlineData(SchemaSerializationMode.ExcludeSchema)>
+    Public Sub BinaryFormatterRoundTrips(mode As SchemaSerializationMode)
+        Dim ds As parkingDataSet = Sample.Filled()
+        ds.SchemaSerializationMode = mode
+        Dim formatter As New BinaryFormatter()
+        Dim stream As New MemoryStream()
+        formatter.Serialize(stream, ds)
+        stream.Position = 0
+
+        Dim copy As Object = formatter.Deserialize(stream)
+        Assert.IsType(Of parkingDataSet)(copy)
+        AssertSameRows(CType(copy, parkingDataSet))
+    End Sub
+End Class
