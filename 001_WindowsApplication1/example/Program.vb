@@ -19,7 +19,7 @@ Module Program
         Dim vehicle As parkingDataSet.VehicleDetailsRow = ds.VehicleDetails.FindByid("V1")
         Console.WriteLine("Vehicle found: {0} {1}, owner {2}, member until {3:yyyy-MM-dd}", vehicle.id, vehicle.vehicleno, vehicle.Name, vehicle.memberExpDate)
 
-        ds.WriteXml(Console.Out, Global.System.Data.XmlWriteMode.WriteSchema)
+        ds.WriteXml(Console.Out, XmlWriteMode.WriteSchema)
         Console.WriteLine()
     End Sub
 End Module

@@ -19,7 +19,7 @@ Module Program
         Dim vehicle As parkingDataSet1.VehicleDetailsRow = ds.VehicleDetails.FindByid("V1")
         Console.WriteLine("Vehicle found: {0} {1}, owner {2}, image {3}, amount {4}", vehicle.id, vehicle.vehicleno, vehicle.Name, vehicle.imgt, vehicle.amount)
 
-        ds.WriteXml(Console.Out, Global.System.Data.XmlWriteMode.WriteSchema)
+        ds.WriteXml(Console.Out, XmlWriteMode.WriteSchema)
         Console.WriteLine()
     End Sub
 End Module
